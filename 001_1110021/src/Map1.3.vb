@@ -124,4 +124,16 @@ Partial Public Class Map1
     End Sub
 
 
+    ''' <summary>
+    ''' Runs after every attack: with no life left the game is over, GAME OVER comes into view and
+    ''' no monster can be attacked any more.
+    ''' </summary>
+    Sub verloren()
+        If leben <= 0 Then
+            Label16.Location = New Point(370, 330)
+            Label16.Visible = True
+            Panel3.Enabled = False
+        End If
+    End Sub
+
 End Class
