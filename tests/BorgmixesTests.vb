@@ -17,15 +17,6 @@ Public Class BorgmixesTests
         Return formen.Map1
     End Function
 
-    ''' <summary>Lets the form's timers run until the condition holds or five seconds pass.</summary>
-    Private Shared Sub Warten(ByVal bedingung As Func(Of Boolean))
-        Dim ende = Date.Now.AddSeconds(5)
-        Do Until bedingung() OrElse Date.Now > ende
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub MenuStartetMix2MitSeinenPreisenUndMonstern()
         Dim karte = MixStarten(Function(m) m.Button2)

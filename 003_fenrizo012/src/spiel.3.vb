@@ -1,16 +1,16 @@
 Partial Public Class spiel
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.WindowState = FormWindowState.Minimized
         Button2.Select()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The menu is shown before this form closes, so there is no moment without a visible
         ' window.
         Form1.Show()
@@ -20,7 +20,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Panel3 is hidden first so that at most one information panel is visible.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Panel3.Visible = False
         ' A click toggles Panel16, so a second click hides it again.
         If Panel16.Visible = False Then
@@ -44,7 +44,7 @@ Partial Public Class spiel
     ''' This mirrors Button6 for Panel3, but hides Panel16 after the toggle rather than before.
     ''' Either way both panels are never shown together.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If Panel3.Visible = False Then
             Panel3.Visible = True
         Else
@@ -59,7 +59,7 @@ Partial Public Class spiel
         Button2.Select()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Panel3.Visible = False
     End Sub
 
@@ -67,7 +67,7 @@ Partial Public Class spiel
     ''' Both players' cards must be dealt before any control is filled, because every value read
     ''' below is set by karten.
     ''' </summary>
-    Private Sub spiel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub spiel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         player1.karten()                            ' Start methode aufrufen ;)
@@ -177,6 +177,9 @@ Partial Public Class spiel
         zrp2k10.Text = Player2.ar10
         zup2k10.Text = Player2.au10
 
+        ' Player 1 moves first.
+        players = True
+        effect = True
         ' Focus goes to Button2 once loading ends, as it does after each panel or minimise action.
         Button2.Select()
     End Sub

@@ -183,27 +183,27 @@ Partial Public Class spiel
     ''' number selects the same card. A new part added to a card must call that card's routine too,
     ''' or clicking it selects nothing.
     ''' </summary>
-    Private Sub p1m1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub p1m1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p1m1.Click
         handkarte1()
     End Sub
 
-    Private Sub pp1m1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pp1m1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pp1m1.Click
         handkarte1()
     End Sub
 
-    Private Sub zop1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zop1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zop1k1.Click
         handkarte1()
     End Sub
 
-    Private Sub zlp1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zlp1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zlp1k1.Click
         handkarte1()
     End Sub
 
-    Private Sub zrp1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zrp1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zrp1k1.Click
         handkarte1()
     End Sub
 
-    Private Sub zup1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zup1k1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zup1k1.Click
         handkarte1()
     End Sub
 
@@ -213,7 +213,7 @@ Partial Public Class spiel
     ''' visible and the timer running, so the same checks repeat on every tick until brett is in
     ''' range or the timer is stopped elsewhere.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The checks are separate If blocks, not ElseIf, so every later check is still evaluated
         ' after the matching evo routine has run. If an evo routine changes brett to a higher
         ' number from 1 to 20, that later branch also runs in the same tick: the timer is switched
@@ -361,27 +361,27 @@ Partial Public Class spiel
     ''' <summary>
     ''' As with card 1, all six parts of card 2 lead to handkarte2.
     ''' </summary>
-    Private Sub pp1m2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pp1m2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pp1m2.Click
         handkarte2()
     End Sub
 
-    Private Sub p1m2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub p1m2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p1m2.Click
         handkarte2()
     End Sub
 
-    Private Sub zop1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zop1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zop1k2.Click
         handkarte2()
     End Sub
 
-    Private Sub zlp1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zlp1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zlp1k2.Click
         handkarte2()
     End Sub
 
-    Private Sub zrp1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zrp1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zrp1k2.Click
         handkarte2()
     End Sub
 
-    Private Sub zup1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub zup1k2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles zup1k2.Click
         handkarte2()
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class spiel
     ''' outside 1 to 20, for evo raising brett, and for the order of switching off, hiding and
     ''' updating.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If brett = 1 Then
             Timer2.Enabled = False
             p1k2.Visible = False
@@ -545,7 +545,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Same dispatch as Timer1_Tick, for hand card 3 and p1k3, with the same rules on brett.
     ''' </summary>
-    Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If brett = 1 Then
             Timer3.Enabled = False
             p1k3.Visible = False
@@ -699,7 +699,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Same dispatch as Timer1_Tick, for hand card 4 and p1k4, with the same rules on brett.
     ''' </summary>
-    Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         If brett = 1 Then
             Timer4.Enabled = False
             p1k4.Visible = False
@@ -853,7 +853,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Same dispatch as Timer1_Tick, for hand card 5 and p1k5, with the same rules on brett.
     ''' </summary>
-    Private Sub Timer5_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer5_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         If brett = 1 Then
             Timer5.Enabled = False
             p1k5.Visible = False

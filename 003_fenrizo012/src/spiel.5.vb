@@ -64,7 +64,7 @@ Partial Public Class spiel
     ''' to 20 do anything. With any other brett the card stays visible and Timer6 keeps its enabled
     ''' state.
     ''' </summary>
-    Private Sub Timer6_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer6_Tick(sender As Object, e As EventArgs) Handles Timer6.Tick
         ' These are separate If blocks, not ElseIf. If an evo call changes brett, a later block in
         ' this same tick can also run.
         If brett = 1 Then
@@ -216,7 +216,7 @@ Partial Public Class spiel
     ''' Same as Timer6_Tick, but for hand card 7 (p1k7). Fields 1 to 20 map to evo1 to evo20. Any
     ''' other brett leaves everything unchanged.
     ''' </summary>
-    Private Sub Timer7_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer7_Tick(sender As Object, e As EventArgs) Handles Timer7.Tick
         If brett = 1 Then
             Timer7.Enabled = False
             p1k7.Visible = False
@@ -362,7 +362,7 @@ Partial Public Class spiel
     ''' Same as Timer6_Tick, but for hand card 8 (p1k8). The timer is disabled before the field
     ''' update so the card is placed only once.
     ''' </summary>
-    Private Sub Timer8_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer8_Tick(sender As Object, e As EventArgs) Handles Timer8.Tick
         If brett = 1 Then
             Timer8.Enabled = False
             p1k8.Visible = False
@@ -504,13 +504,13 @@ Partial Public Class spiel
     Private Sub zrp1k9_Click(sender As Object, e As EventArgs) Handles zrp1k9.Click
         handkarte9()
     End Sub
-    Private Sub zup1k9_Click(sender As Object, e As EventArgs)
+    Private Sub zup1k9_Click(sender As Object, e As EventArgs) Handles zup1k9.Click
         handkarte9()
     End Sub
     ''' <summary>
     ''' Same as Timer6_Tick, but for hand card 9 (p1k9). Only brett values 1 to 20 have an effect.
     ''' </summary>
-    Private Sub Timer9_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer9_Tick(sender As Object, e As EventArgs) Handles Timer9.Tick
         If brett = 1 Then
             Timer9.Enabled = False
             p1k9.Visible = False
@@ -637,28 +637,28 @@ Partial Public Class spiel
     ''' <summary>
     ''' Each of these handlers for card 10 calls handkarte10 and nothing else.
     ''' </summary>
-    Private Sub pp1m10_Click(sender As Object, e As EventArgs)
+    Private Sub pp1m10_Click(sender As Object, e As EventArgs) Handles pp1m10.Click
         handkarte10()
     End Sub
-    Private Sub p1m10_Click(sender As Object, e As EventArgs)
+    Private Sub p1m10_Click(sender As Object, e As EventArgs) Handles p1m10.Click
         handkarte10()
     End Sub
-    Private Sub zop1k10_Click(sender As Object, e As EventArgs)
+    Private Sub zop1k10_Click(sender As Object, e As EventArgs) Handles zop1k10.Click
         handkarte10()
     End Sub
-    Private Sub zlp1k10_Click(sender As Object, e As EventArgs)
+    Private Sub zlp1k10_Click(sender As Object, e As EventArgs) Handles zlp1k10.Click
         handkarte10()
     End Sub
-    Private Sub zrp1k10_Click(sender As Object, e As EventArgs)
+    Private Sub zrp1k10_Click(sender As Object, e As EventArgs) Handles zrp1k10.Click
         handkarte10()
     End Sub
-    Private Sub zup1k10_Click(sender As Object, e As EventArgs)
+    Private Sub zup1k10_Click(sender As Object, e As EventArgs) Handles zup1k10.Click
         handkarte10()
     End Sub
     ''' <summary>
     ''' Same as Timer6_Tick, but for hand card 10 (p1k10), the last card of player 1.
     ''' </summary>
-    Private Sub Timer10_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer10_Tick(sender As Object, e As EventArgs) Handles Timer10.Tick
         If brett = 1 Then
             Timer10.Enabled = False
             p1k10.Visible = False
@@ -787,29 +787,29 @@ Partial Public Class spiel
     ''' Player 2's card 1 is routed to handkarte11, so karte numbers keep running past player 1's
     ''' ten cards.
     ''' </summary>
-    Private Sub pp2m1_Click(sender As Object, e As EventArgs)
+    Private Sub pp2m1_Click(sender As Object, e As EventArgs) Handles pp2m1.Click
         handkarte11()
     End Sub
-    Private Sub p2m1_Click(sender As Object, e As EventArgs)
+    Private Sub p2m1_Click(sender As Object, e As EventArgs) Handles p2m1.Click
         handkarte11()
     End Sub
-    Private Sub zop2k1_Click(sender As Object, e As EventArgs)
+    Private Sub zop2k1_Click(sender As Object, e As EventArgs) Handles zop2k1.Click
         handkarte11()
     End Sub
-    Private Sub zlp2k1_Click(sender As Object, e As EventArgs)
+    Private Sub zlp2k1_Click(sender As Object, e As EventArgs) Handles zlp2k1.Click
         handkarte11()
     End Sub
-    Private Sub zrp2k1_Click(sender As Object, e As EventArgs)
+    Private Sub zrp2k1_Click(sender As Object, e As EventArgs) Handles zrp2k1.Click
         handkarte11()
     End Sub
-    Private Sub zup2k1_Click(sender As Object, e As EventArgs)
+    Private Sub zup2k1_Click(sender As Object, e As EventArgs) Handles zup2k1.Click
         handkarte11()
     End Sub
     ''' <summary>
     ''' Same as Timer6_Tick, but for player 2's hand card 1 (p2k1). Timer11 pairs with karte 11, not
     ''' with the card's own index 1.
     ''' </summary>
-    Private Sub Timer11_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer11_Tick(sender As Object, e As EventArgs) Handles Timer11.Tick
         If brett = 1 Then
             Timer11.Enabled = False
             p2k1.Visible = False
@@ -939,28 +939,28 @@ Partial Public Class spiel
             zup2k1.Cursor = Cursors.Default
         End If
     End Sub
-    Private Sub pp2m2_Click(sender As Object, e As EventArgs)
+    Private Sub pp2m2_Click(sender As Object, e As EventArgs) Handles pp2m2.Click
         handkarte12()
     End Sub
-    Private Sub p2m2_Click(sender As Object, e As EventArgs)
+    Private Sub p2m2_Click(sender As Object, e As EventArgs) Handles p2m2.Click
         handkarte12()
     End Sub
-    Private Sub zop2k2_Click(sender As Object, e As EventArgs)
+    Private Sub zop2k2_Click(sender As Object, e As EventArgs) Handles zop2k2.Click
         handkarte12()
     End Sub
-    Private Sub zlp2k2_Click(sender As Object, e As EventArgs)
+    Private Sub zlp2k2_Click(sender As Object, e As EventArgs) Handles zlp2k2.Click
         handkarte12()
     End Sub
-    Private Sub zrp2k2_Click(sender As Object, e As EventArgs)
+    Private Sub zrp2k2_Click(sender As Object, e As EventArgs) Handles zrp2k2.Click
         handkarte12()
     End Sub
-    Private Sub zup2k2_Click(sender As Object, e As EventArgs)
+    Private Sub zup2k2_Click(sender As Object, e As EventArgs) Handles zup2k2.Click
         handkarte12()
     End Sub
     ''' <summary>
     ''' Same as Timer6_Tick, but for player 2's hand card 2 (p2k2), which pairs with karte 12.
     ''' </summary>
-    Private Sub Timer12_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer12_Tick(sender As Object, e As EventArgs) Handles Timer12.Tick
         If brett = 1 Then
             Timer12.Enabled = False
             p2k2.Visible = False

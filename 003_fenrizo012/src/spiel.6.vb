@@ -5,7 +5,7 @@ Partial Public Class spiel
     ''' Timer13 belongs to the third card of the second player's hand (p2k3). In general Timer(10 +
     ''' n) hides p2kn, so Timer17 hides p2k7.
     ''' </summary>
-    Private Sub Timer13_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer13_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer13.Tick
         ' brett picks which evoN runs, one per square from 1 to 20. Each check is its own If
         ' rather than ElseIf, so later checks read brett again after an earlier evoN has returned.
         If brett = 1 Then
@@ -183,7 +183,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Timer14 follows the same steps as Timer13 for the fourth hand card, p2k4.
     ''' </summary>
-    Private Sub Timer14_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer14_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer14.Tick
         If brett = 1 Then
             ' Switching the timer off first keeps the board update to a single tick.
             Timer14.Enabled = False
@@ -345,7 +345,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Timer15 hides p2k5 and then runs evoN for the square in brett.
     ''' </summary>
-    Private Sub Timer15_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer15_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer15.Tick
         If brett = 1 Then
             ' This is disabled before evoN so a slow board update does not meet another tick of
             ' this timer.
@@ -506,7 +506,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Timer16 hides p2k6 and updates the square in brett, doing so once per run.
     ''' </summary>
-    Private Sub Timer16_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer16_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer16.Tick
         If brett = 1 Then
             ' Turning the timer off first means the hide and evoN happen once.
             Timer16.Enabled = False
@@ -666,7 +666,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Timer17 hides p2k7 before running evoN for the square in brett.
     ''' </summary>
-    Private Sub Timer17_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer17_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer17.Tick
         If brett = 1 Then
             ' The timer is disabled before evoN so the tick acts only once.
             Timer17.Enabled = False
@@ -826,7 +826,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Timer18 hides p2k8 and runs evoN for the chosen square.
     ''' </summary>
-    Private Sub Timer18_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer18_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer18.Tick
         If brett = 1 Then
             ' The timer is disabled first so this work runs on one tick only.
             Timer18.Enabled = False
@@ -985,7 +985,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Timer19 hides p2k9, then updates the square in brett.
     ''' </summary>
-    Private Sub Timer19_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer19_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer19.Tick
         If brett = 1 Then
             ' The timer is turned off before evoN so the update happens once.
             Timer19.Enabled = False

@@ -11,7 +11,7 @@ Partial Public Class spiel
     ''' hand whichever square it went to. In the click handlers, brett is always set before Timer20
     ''' is enabled, so the tick sees the square of the latest placement.
     ''' </summary>
-    Private Sub Timer20_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer20_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer20.Tick
         ' These are separate If blocks, not ElseIf, so each test reads brett again after the
         ' previous evo call has returned. Only one evo runs per tick as long as the evo that was
         ' called leaves brett as it is.
@@ -161,7 +161,7 @@ Partial Public Class spiel
     ''' default before any card is picked, no block matches and the click does nothing. A click on a
     ''' square that is not 0 does nothing either.
     ''' </summary>
-    Private Sub x1y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x1y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x1y1pp.Click
         If karte = 1 And x1y1panel = 0 And effect = True Then
             ' brett is set before the timer starts because the tick handler reads it to choose the
             ' evo step for this square.
@@ -292,7 +292,7 @@ Partial Public Class spiel
     ''' Square x2y1, board square 2 in the first row, where brett equals the column number. Only the
     ''' square variable and the value of brett differ from x1y1.
     ''' </summary>
-    Private Sub x2y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x2y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x2y1pp.Click
         If karte = 1 And x2y1panel = 0 And effect = True Then
             brett = 2
             hand()
@@ -417,7 +417,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Square x3y1, board square 3. The rules are the same as for x1y1.
     ''' </summary>
-    Private Sub x3y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x3y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x3y1pp.Click
         If karte = 1 And x3y1panel = 0 And effect = True Then
             brett = 3
             hand()
@@ -542,7 +542,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Square x4y1, board square 4. The rules are the same as for x1y1.
     ''' </summary>
-    Private Sub x4y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x4y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x4y1pp.Click
         If karte = 1 And x4y1panel = 0 And effect = True Then
             brett = 4
             hand()
@@ -667,7 +667,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Square x5y1, board square 5, the last square of the first row. The next row starts at 6.
     ''' </summary>
-    Private Sub x5y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x5y1pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x5y1pp.Click
         If karte = 1 And x5y1panel = 0 And effect = True Then
             brett = 5
             hand()
@@ -794,7 +794,7 @@ Partial Public Class spiel
     ''' 1) * 5 + x, here (2 - 1) * 5 + 1 = 6. The card, square and effect rules are the same as for
     ''' x1y1.
     ''' </summary>
-    Private Sub x1y2pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x1y2pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x1y2pp.Click
         If karte = 1 And x1y2panel = 0 And effect = True Then
             brett = 6
             hand()
@@ -920,7 +920,7 @@ Partial Public Class spiel
     ''' Square x2y2: (2 - 1) * 5 + 2 = 7. The same three conditions apply, and card N still starts
     ''' TimerN.
     ''' </summary>
-    Private Sub x2y2pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x2y2pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x2y2pp.Click
         If karte = 1 And x2y2panel = 0 And effect = True Then
             brett = 7
             hand()
@@ -1046,7 +1046,7 @@ Partial Public Class spiel
     ''' Square x3y2: (2 - 1) * 5 + 3 = 8. The same three conditions apply, and card N still starts
     ''' TimerN.
     ''' </summary>
-    Private Sub x3y2pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub x3y2pp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x3y2pp.Click
         If karte = 1 And x3y2panel = 0 And effect = True Then
             brett = 8
             hand()

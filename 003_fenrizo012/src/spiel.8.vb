@@ -7,7 +7,7 @@ Partial Public Class spiel
     ''' runs sets effect to False, so the test fails in every later block of this handler.
     ''' </summary>
     Private Sub x4y2pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x4y2pp.Click
         ' And does not short-circuit, so all three comparisons are always evaluated. Each one
         ' yields a Boolean, so the result is the plain logical conjunction. A block runs only for
         ' this card number, on a free field, while moves are open.
@@ -149,7 +149,7 @@ Partial Public Class spiel
     ''' must be 0, effect must be True, and the first block that runs closes the gate for the rest.
     ''' </summary>
     Private Sub x5y2pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x5y2pp.Click
         ' brett is set before hand() and effect is cleared after it, in the same order as for
         ' x4y2. hand() therefore sees field 10 with effect still True.
         If karte = 1 And x5y2panel = 0 And effect = True Then
@@ -280,7 +280,7 @@ Partial Public Class spiel
     ''' to 1. A karte value outside 1 to 20 leaves the field, the hand and effect unchanged.
     ''' </summary>
     Private Sub x1y3pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x1y3pp.Click
         ' The block runs only while x1y3panel is 0. This handler never changes that value, so a
         ' later click on this field is refused only because effect is False, not because the field
         ' is marked taken.
@@ -413,7 +413,7 @@ Partial Public Class spiel
     ''' karte.
     ''' </summary>
     Private Sub x2y3pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x2y3pp.Click
         ' effect is tested in each block rather than once at the top. This test is what stops the
         ' later blocks after a placement, so it cannot be dropped from any block without allowing
         ' a second timer per click.
@@ -544,7 +544,7 @@ Partial Public Class spiel
     ''' gate, the order of steps and the card-to-timer mapping are the same as for x4y2.
     ''' </summary>
     Private Sub x3y3pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x3y3pp.Click
         ' If hand() is changed to read or set effect, keep in mind that it is called while effect
         ' is still True and that effect is set to False right after it returns.
         If karte = 1 And x3y3panel = 0 And effect = True Then
@@ -675,7 +675,7 @@ Partial Public Class spiel
     ''' fields.
     ''' </summary>
     Private Sub x4y3pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x4y3pp.Click
         ' Each block enables exactly one timer. Enabling a second timer in a block would break the
         ' rule that one click starts only the chosen card's effect.
         If karte = 1 And x4y3panel = 0 And effect = True Then
@@ -805,7 +805,7 @@ Partial Public Class spiel
     ''' is the last field of the third row, so the next handler wraps to x1y4 and field 16.
     ''' </summary>
     Private Sub x5y3pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x5y3pp.Click
         ' The field must still read 0 and effect must still be True. If either is false, the click
         ' is ignored and nothing else changes.
         If karte = 1 And x5y3panel = 0 And effect = True Then
@@ -935,7 +935,7 @@ Partial Public Class spiel
     ''' the other handlers, card n enables Timer n, and only one block can run per click.
     ''' </summary>
     Private Sub x1y4pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x1y4pp.Click
         ' The three conditions are combined with And. Swapping the order of the terms changes
         ' nothing, because all three are always evaluated.
         If karte = 1 And x1y4panel = 0 And effect = True Then
@@ -1066,7 +1066,7 @@ Partial Public Class spiel
     ''' is the highest field number any of these handlers assign to brett.
     ''' </summary>
     Private Sub x2y4pp_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles x2y4pp.Click
         ' brett is written only inside an accepted block. A refused click therefore leaves brett
         ' at the field of the previous accepted move, or 0 if no move has been accepted.
         If karte = 1 And x2y4panel = 0 And effect = True Then

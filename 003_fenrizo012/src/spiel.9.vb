@@ -9,7 +9,7 @@ Partial Public Class spiel
     ''' at most one can match because karte holds a single value. Nothing happens if no card is
     ''' selected, the cell is owned, or a placement is still running.
     ''' </summary>
-    Private Sub x3y4pp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub x3y4pp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles x3y4pp.Click
         If karte = 1 And x3y4panel = 0 And effect = True Then
             ' brett is set before hand() is called and before the timer is enabled.
             brett = 18
@@ -137,7 +137,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Same as the x3y4 handler, for cell 19.
     ''' </summary>
-    Private Sub x4y4pp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub x4y4pp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles x4y4pp.Click
         If karte = 1 And x4y4panel = 0 And effect = True Then
             brett = 19
             hand()
@@ -262,7 +262,7 @@ Partial Public Class spiel
     ''' <summary>
     ''' Same as the x3y4 handler, for cell 20.
     ''' </summary>
-    Private Sub x5y4pp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub x5y4pp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles x5y4pp.Click
         If karte = 1 And x5y4panel = 0 And effect = True Then
             brett = 20
             hand()

@@ -353,6 +353,7 @@ Partial Public Class spiel
     Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
     Friend WithEvents Label68 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' At class level, Dim declares a Private field. None of these five have initializers, so
