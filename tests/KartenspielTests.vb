@@ -102,6 +102,22 @@ Public Class KartenspielTests
         Assert.True(formen.Form1.Visible)
     End Sub
 
+    <Fact>
+    Public Sub TafelnUndBeenden()
+        spielform.Button5.PerformClick()
+        Assert.True(spielform.Panel3.Visible)
+        spielform.Button6.PerformClick()
+        Assert.False(spielform.Panel3.Visible)
+        Assert.True(spielform.Panel16.Visible)
+        spielform.Button8.PerformClick()
+        Assert.False(spielform.Panel16.Visible)
+        spielform.Button5.PerformClick()
+        spielform.Button7.PerformClick()
+        Assert.False(spielform.Panel3.Visible)
+        spielform.Button1.PerformClick()
+        Assert.True(spielform.IsDisposed)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         spielform.Close()
         formen.Form1.Close()
