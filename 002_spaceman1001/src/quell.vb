@@ -77,8 +77,8 @@ Module quell
             mon6q = 25
         End If
         If r1 = 1 Then
-            mon6q = 25
-            mon5q = 21
+            mon6q = 21
+            mon5q = 25
         End If
         gamsc.mon5q = mon5q
         gamsc.mon6q = mon6q
